@@ -1,0 +1,11 @@
+Public Class Tests
+
+    <Fact>
+    Public Sub MainPrintsHello()
+        Dim output As New StringWriter()
+        Console.SetOut(output)
+        Module1.Main()
+        Assert.Equal("Hello" & Environment.NewLine, output.ToString())
+    End Sub
+
+End Class
