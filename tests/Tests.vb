@@ -8,4 +8,9 @@ Public Class Tests
         Assert.Equal("Hello" & Environment.NewLine, output.ToString())
     End Sub
 
+    <Fact>
+    Public Sub GetStringReadsString1()
+        Assert.Equal("Hello", Resources.GetString(Resources.StringResources.String1))
+    End Sub
+
 End Class
