@@ -2,7 +2,6 @@
 Namespace Global.Microsoft.SPOT
 
     Public NotInheritable Class Debug
-        ' The device's debug output is the console here.
         Public Shared Sub Print(ByVal text As String)
             Console.WriteLine(text)
         End Sub
